@@ -3,10 +3,12 @@ Public Class Form1
     Dim showadmin As Boolean
     ''' <summary>
     ''' Draws until every rule holds, jumping back to start otherwise. Int(Rnd() * N) gives 0 to
-    ''' N-1, so a box holding 10 yields 1 to 9 once zeros are rejected. Each box must exceed 1 or
-    ''' this never ends.
+    ''' N-1, so a box holding 10 yields 1 to 9 once zeros are rejected. A box not above 1, or a
+    ''' kind of fraction that the boxes can't give, leaves the fraction as it was.
     ''' </summary>
     Sub shownamber()
+        If Val(Txtbast.Text) <= 1 Or Val(Txtmaqam.Text) <= 1 Or Val(Txtadd.Text) <= 1 Then Exit Sub
+        If (Radio1.Checked = True And Val(Txtmaqam.Text) <= 2) Or (Radio2.Checked = True And Val(Txtbast.Text) <= 2) Then Exit Sub
 start:
         Randomize()
         randomPick = Int(Rnd() * 4)

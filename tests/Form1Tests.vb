@@ -46,6 +46,33 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' On a thread of its own, so that a draw that never ends fails the test instead of hanging it.
+    <Fact>
+    Public Sub NewFractionKeepsTheFractionWhenTheBoxesCannotGiveOne()
+        Dim before As String = Nothing, after As String = Nothing
+        Dim t As New Threading.Thread(
+            Sub()
+                Using f = Started()
+                    f.Button2.PerformClick()
+                    before = f.n1.Text & " " & f.n2.Text & "/" & f.n3.Text
+                    f.Txtadd.Text = "1"
+                    f.Button2.PerformClick()
+                    f.Txtadd.Text = "10"
+                    f.Txtmaqam.Text = "2"
+                    f.Button2.PerformClick()
+                    f.Txtmaqam.Text = "10"
+                    f.Txtbast.Text = "2"
+                    f.Radio2.Checked = True
+                    f.Button2.PerformClick()
+                    after = f.n1.Text & " " & f.n2.Text & "/" & f.n3.Text
+                End Using
+            End Sub)
+        t.IsBackground = True
+        t.Start()
+        Assert.True(t.Join(10000))
+        Assert.Equal(before, after)
+    End Sub
+
     <Fact>
     Public Sub FractionKindSetsTheOrderOfNumeratorAndDenominator()
         Using f = Started()
