@@ -6,7 +6,7 @@ Public Class Form1
     ''' N-1, so a box holding 10 yields 1 to 9 once zeros are rejected. A box not above 1, or a
     ''' kind of fraction that the boxes can't give, leaves the fraction as it was.
     ''' </summary>
-    Sub shownamber()
+    Sub shownumber()
         If Val(Txtbast.Text) <= 1 Or Val(Txtmaqam.Text) <= 1 Or Val(Txtadd.Text) <= 1 Then Exit Sub
         If (Radio1.Checked = True And Val(Txtmaqam.Text) <= 2) Or (Radio2.Checked = True And Val(Txtbast.Text) <= 2) Then Exit Sub
 start:
@@ -57,7 +57,7 @@ start:
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Call shownamber()
+        Call shownumber()
     End Sub
 
     Private Sub Btnadmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnadmin.Click
